@@ -2,13 +2,14 @@ Public Class Form1
 
     Private Sub btnListarDiretorios_Click(sender As Object, e As EventArgs) Handles btnListarDiretorios.Click
         lbDiretorios.Items.Clear()
+        lblDiretorios.Text = String.Empty
 
         Try
             Dim raiz As String = IIf(txtDiretorioRaiz.Text = String.Empty, "c:\", txtDiretorioRaiz.Text)
             Dim criterio As String = IIf(txtCriterioDiretorio.Text = String.Empty, "*", txtCriterioDiretorio.Text)
-            ' With the box checked, every subfolder under the root is searched. One folder that
-            ' can't be read raises an exception, so nothing is listed.
-            Dim diretorios As String() = IO.Directory.GetDirectories(raiz, criterio, IIf(chkOpcao.Checked, IO.SearchOption.AllDirectories, IO.SearchOption.TopDirectoryOnly))
+            ' With the box checked, every subfolder under the root is searched; one that can't
+            ' be read is skipped.
+            Dim diretorios As String() = If(chkOpcao.Checked, TodosOsDiretorios(raiz, criterio), IO.Directory.GetDirectories(raiz, criterio, IO.SearchOption.TopDirectoryOnly))
 
             For Each diretorio In diretorios
                 lbDiretorios.Items.Add(diretorio)
@@ -22,8 +23,22 @@ Public Class Form1
         End Try
     End Sub
 
+    ' Every level under the folder, as AllDirectories, but a subfolder that can't be read is
+    ' skipped; the folder itself must be readable.
+    Private Function TodosOsDiretorios(pasta As String, criterio As String) As String()
+        Dim encontrados As New List(Of String)(IO.Directory.GetDirectories(pasta, criterio))
+        For Each subpasta In IO.Directory.GetDirectories(pasta)
+            Try
+                encontrados.AddRange(TodosOsDiretorios(subpasta, criterio))
+            Catch ex As UnauthorizedAccessException
+            End Try
+        Next
+        Return encontrados.ToArray()
+    End Function
+
     Private Sub btnListarArquivos_Click(sender As Object, e As EventArgs) Handles btnListarArquivos.Click
         lbArquivos.Items.Clear()
+        lblArquivos.Text = String.Empty
 
         ' Se selecionou um diretório
         If Not (lbDiretorios.SelectedItem = Nothing) Then
@@ -43,8 +58,7 @@ Public Class Form1
 
                     lblArquivos.Text = lbArquivos.Items.Count.ToString & " Arquivos encontrados."
                 Else
-                    ' This text goes in as a list item, and the count label keeps its earlier
-                    ' text.
+                    ' This text goes in as a list item, and the count label stays empty.
                     lbArquivos.Items.Add("Nenhum arquivo encontrado")
                 End If
 

@@ -5,6 +5,8 @@ Public Class Form1Tests
 
     Private ReadOnly raiz As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
     Private ReadOnly form As New VBNET_Arquivos.Form1()
+    ' Closes a message box that a listing shows, so that the test goes on.
+    Private WithEvents fechador As New Windows.Forms.Timer With {.Interval = 200, .Enabled = True}
 
     Public Sub New()
         Directory.CreateDirectory(Path.Combine(raiz, "pa"))
@@ -16,7 +18,15 @@ Public Class Form1Tests
         form.txtDiretorioRaiz.Text = raiz
     End Sub
 
+    Private Sub FecharMensagens() Handles fechador.Tick
+        For Each janela In Windows.Forms.Application.OpenForms.Cast(Of Windows.Forms.Form)().Where(Function(f) f IsNot form).ToArray()
+            janela.Close()
+        Next
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
+        Diagnostics.Process.Start("chmod", "-R u+rwx " & raiz).WaitForExit()
+        fechador.Dispose()
         form.Dispose()
         Directory.Delete(raiz, True)
     End Sub
@@ -55,5 +65,8 @@ Public Class Form1Tests
         Assert.Equal({"outro", "pa", "pb"}, ListarDiretorios("", False))
         Assert.Equal({"a.txt", "b.log"}, ListarArquivos("pa", ""))
         Assert.Equal({"Nenhum arquivo encontrado"}, ListarArquivos("pb", "*.txt"))
+        ' A subfolder that can't be read is skipped; the rest are still listed.
+        Diagnostics.Process.Start("chmod", "0 " & Path.Combine(raiz, "pb")).WaitForExit()
+        Assert.Equal({"pa", "pb"}, ListarDiretorios("p*", True))
     End Sub
 End Class
